@@ -41,8 +41,8 @@ Public Class Form1
             Dim prescaler As Decimal = CDec(cbxpsc.Text)
             Dim systemclock As Decimal = CDec(cbxscl.Text)
             Dim ocr As Decimal = CDec(nudOCR.Value)
-            If CheckBox1.Checked Then prescaler *= 2
             prescaler = systemclock / (freq * (1 + ocr))
+            If CheckBox1.Checked Then prescaler /= 2
             cbxpsc.Text = prescaler.ToString
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fatal Error")

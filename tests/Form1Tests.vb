@@ -66,6 +66,9 @@ Public Class Form1Tests
         SetFields("1000000", "1", 124, 1000, False)
         ClickLink("LinkLabel2")
         Assert.Equal(8D, Field("cbxpsc"))
+        SetFields("1000000", "1", 124, 500, True)
+        ClickLink("LinkLabel2")
+        Assert.Equal(8D, Field("cbxpsc"))
     End Sub
 
     <Fact>
