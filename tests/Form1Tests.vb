@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Timerrechner2._0
-
 Public Class Form1Tests
 
     Private ReadOnly form As New Form1
